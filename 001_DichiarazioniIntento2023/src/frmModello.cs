@@ -1,0 +1,10 @@
+namespace DichiarazioniIntento2023
+{
+	public partial class frmModello
+	{
+		public frmModello()
+		{
+			InitializeComponent();
+		}
+	}
+}
