@@ -16,6 +16,14 @@ namespace DichiarazioniIntento2023
 			Colonne(Tabella("Aziende"), typeof(string), "Denominazione", "CF", "PIVA", "SESSO", "DATANASCITA", "COMUNENASCITA", "PRNASCITA",
 				"RDenominazione", "RCF", "RCFSOC", "RCODICECARICA", "RSESSO", "RDATANASCITA", "RCOMUNENASCITA", "RPRNASCITA", "TEL", "EMAIL", "INTCF");
 			Colonne(Tabella("Destinatari"), typeof(string), "CF", "PIVA", "COGNOME", "NOME", "SESSO", "DENOMINAZIONE");
+			DataTable dichiarazioni = Tabella("Dichiarazioni");
+			Colonne(dichiarazioni, typeof(int), "IDAzienda", "NUMERO", "TIPO_IMPEGNO", "IMPORTAZIONI", "DICRIF", "TIPOPLAFON");
+			Colonne(dichiarazioni, typeof(DateTime), "DATACREAZIONE");
+			Colonne(dichiarazioni, typeof(decimal), "IMPOPERAZIONE", "IMPFINOACONCORRENZA");
+			Colonne(dichiarazioni, typeof(bool), "FIRMA", "INTEGRATIVA", "DOGANA",
+				"DICIVAPRESENTATA", "ESPORTAZIONI", "CESSIONIINTRA", "CESSIONISANMARINO", "OPASSIMILATE", "OPSTRAORDINARIE");
+			Colonne(dichiarazioni, typeof(string), "DATAFIRMA", "FIRMAST", "DATAIMPEGNO", "FIRMASTINT", "DESCRIZIONEMERCE", "PROTOCOLLO1", "PROTOCOLLO2",
+				"DESTCF", "DESTPIVA", "DESTCOGNOME", "DESTNOME", "DESTSESSO", "DESTDENOMINAZIONE");
 			if (File.Exists(Percorso))
 				ReadXml(Percorso, XmlReadMode.IgnoreSchema);
 			AcceptChanges();
@@ -23,6 +31,7 @@ namespace DichiarazioniIntento2023
 
 		public DataTable Aziende => Tables["Aziende"];
 		public DataTable Destinatari => Tables["Destinatari"];
+		public DataTable Dichiarazioni => Tables["Dichiarazioni"];
 
 		static string Percorso => Path.Combine(Cartella, "DI2023.xml");
 

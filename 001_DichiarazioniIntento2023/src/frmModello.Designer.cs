@@ -1250,6 +1250,7 @@ namespace DichiarazioniIntento2023
 			this.txtIMPFINOACONCORRENZA.Properties.MaskSettings.Set("MaskManagerType", typeof(DevExpress.Data.Mask.NumericMaskManager));
 			this.txtIMPFINOACONCORRENZA.Properties.MaskSettings.Set("MaskManagerSignature", "allowNull=False");
 			this.txtIMPFINOACONCORRENZA.Properties.MaskSettings.Set("mask", "n");
+			this.txtIMPFINOACONCORRENZA.Properties.MaskSettings.Set("culture", "it");
 			this.txtIMPFINOACONCORRENZA.Properties.UseMaskAsDisplayFormat = true;
 			this.txtIMPFINOACONCORRENZA.Size = new System.Drawing.Size(120, 20);
 			this.txtIMPFINOACONCORRENZA.TabIndex = 6;

@@ -1,7 +1,12 @@
 using System;
+using System.Collections.Generic;
 using System.Data;
+using System.Globalization;
+using System.Linq;
+using System.Text.RegularExpressions;
 using System.Windows.Forms;
 using DevExpress.XtraBars;
+using DevExpress.XtraEditors;
 
 namespace DichiarazioniIntento2023
 {
@@ -9,13 +14,33 @@ namespace DichiarazioniIntento2023
 	{
 		internal readonly Archivio archivio = new Archivio();
 		internal DataRow azienda;
+		// The designer's values of the declaration's fields, given to a company with no declaration.
+		readonly DataRow predefinita;
+		// The option pairs, each kept as the number of its checked option, the sex as its letter.
+		readonly Dictionary<string, RadioButton[]> opzioni;
 
 		public frmModello()
 		{
 			InitializeComponent();
+			lblANNODICHIARAZIONE.Text = "2023";
+			opzioni = new Dictionary<string, RadioButton[]>
+			{
+				["TIPO_IMPEGNO"] = new[] { optTIPO_IMPEGNO_1, optTIPO_IMPEGNO_2 },
+				["IMPORTAZIONI"] = new[] { optACQUISTI, optIMPORTAZIONI },
+				["DICRIF"] = new[] { optDicRif1, optDicRif2 },
+				["DESTSESSO"] = new[] { optSessoM, optSessoF },
+				["TIPOPLAFON"] = new[] { optTIPOPLAFON_1, optTIPOPLAFON_2 },
+			};
+			predefinita = archivio.Dichiarazioni.Clone().NewRow();
+			Leggi(predefinita);
 			BarButtonItemAziende.ItemClick += BarButtonItemAziende_ItemClick;
 			BarButtonItemAnagrafiche.ItemClick += BarButtonItemAnagrafiche_ItemClick;
+			BarButtonItemSalva.ItemClick += BarButtonItemSalva_ItemClick;
+			BarButtonItemElimina.ItemClick += BarButtonItemElimina_ItemClick;
+			BarButtonItemInfo.ItemClick += BarButtonItemInfo_ItemClick;
 			cmdHelp.Click += cmdHelp_Click;
+			optDicRif1.CheckedChanged += optDicRif_CheckedChanged;
+			optDicRif2.CheckedChanged += optDicRif_CheckedChanged;
 			ImpostaAzienda(archivio.Aziende.Rows.Count > 0 ? archivio.Aziende.Rows[0] : null);
 		}
 
@@ -24,6 +49,28 @@ namespace DichiarazioniIntento2023
 		void BarButtonItemAnagrafiche_ItemClick(object sender, ItemClickEventArgs e) => Elenco(archivio.Destinatari, null);
 
 		void cmdHelp_Click(object sender, EventArgs e) => Elenco(archivio.Destinatari, CopiaDestinatario);
+
+		void BarButtonItemSalva_ItemClick(object sender, ItemClickEventArgs e)
+		{
+			if (!Salva())
+				MessageBox.Show("Nessuna azienda selezionata: sceglierla con Aziende.", Text, MessageBoxButtons.OK, MessageBoxIcon.Warning);
+		}
+
+		void BarButtonItemElimina_ItemClick(object sender, ItemClickEventArgs e)
+		{
+			if (MessageBox.Show("Eliminare la dichiarazione?", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) == DialogResult.Yes)
+				Elimina();
+		}
+
+		void BarButtonItemInfo_ItemClick(object sender, ItemClickEventArgs e)
+			=> MessageBox.Show(Text + "\nVersione " + GetType().Assembly.GetName().Version, BarButtonItemInfo.Caption, MessageBoxButtons.OK, MessageBoxIcon.Information);
+
+		// The amount beside the checked option is the one that can be typed.
+		void optDicRif_CheckedChanged(object sender, EventArgs e)
+		{
+			txtIMPOPERAZIONE.Enabled = optDicRif1.Checked;
+			txtIMPFINOACONCORRENZA.Enabled = optDicRif2.Checked;
+		}
 
 		// Opens a table of the archive in the list; OK saves the archive and hands on the chosen row.
 		void Elenco(DataTable tabella, Action<DataRow> scelta)
@@ -36,7 +83,8 @@ namespace DichiarazioniIntento2023
 				}
 		}
 
-		// Makes a company current: its fields fill the labels named after them, its name the status bar.
+		// Makes a company current: its fields fill the labels named after them, its name the status bar, and its
+		// declaration the form.
 		internal void ImpostaAzienda(DataRow riga)
 		{
 			azienda = riga;
@@ -44,6 +92,7 @@ namespace DichiarazioniIntento2023
 				if (colonna.ColumnName != "ID")
 					Campo("lbl" + colonna.ColumnName).Text = riga?[colonna].ToString();
 			BarStaticItemAzienda.Caption = riga == null ? "Azienda" : riga["Denominazione"].ToString();
+			MostraDichiarazione();
 		}
 
 		// Copies a recipient into the recipient's fields of the declaration.
@@ -57,6 +106,106 @@ namespace DichiarazioniIntento2023
 			optSessoF.Checked = destinatario["SESSO"].ToString().ToUpper() == "F";
 		}
 
-		Control Campo(string nome) => Controls.Find(nome, true)[0];
+		// The current company's declaration in the archive, if it has one.
+		internal DataRow Dichiarazione()
+			=> azienda == null ? null : archivio.Dichiarazioni.Select().FirstOrDefault(riga => riga["IDAzienda"].Equals(azienda["ID"]));
+
+		// Fills the form with the current company's declaration, or with the designer's values.
+		void MostraDichiarazione()
+		{
+			DataRow riga = Dichiarazione();
+			Scrivi(riga ?? predefinita);
+			lblID.Text = riga?["ID"].ToString() ?? "0";
+			lblDATACREAZIONEMOD.Text = riga == null ? "" : ((DateTime)riga["DATACREAZIONE"]).ToString("dd/MM/yyyy");
+			lblAnomalia.Visible = false;
+		}
+
+		// Writes the form into the current company's declaration, a new one with the next ID and today's date
+		// when it has none, and saves the archive. False when no company is current.
+		internal bool Salva()
+		{
+			if (azienda == null)
+				return false;
+			DataRow riga = Dichiarazione();
+			if (riga == null)
+			{
+				riga = archivio.Dichiarazioni.NewRow();
+				riga["IDAzienda"] = azienda["ID"];
+				riga["DATACREAZIONE"] = DateTime.Today;
+				archivio.Dichiarazioni.Rows.Add(riga);
+			}
+			Leggi(riga);
+			archivio.Salva();
+			MostraDichiarazione();
+			lblAnomalia.Visible = Anomalie().Count > 0;
+			return true;
+		}
+
+		// Removes the current company's declaration from the archive and gives the form the designer's values.
+		internal void Elimina()
+		{
+			Dichiarazione()?.Delete();
+			archivio.Salva();
+			MostraDichiarazione();
+		}
+
+		// The anomalies that the form's fields imply.
+		internal List<string> Anomalie()
+		{
+			var anomalie = new List<string>();
+			if (azienda == null)
+				anomalie.Add("Nessuna azienda selezionata");
+			if (!DateTime.TryParseExact(txtDATAFIRMA.Text, "dd/MM/yyyy", CultureInfo.InvariantCulture, DateTimeStyles.None, out _))
+				anomalie.Add("Data della firma non valida (gg/mm/aaaa)");
+			if (txtDESCRIZIONEMERCE.Text.Trim() == "")
+				anomalie.Add("Manca la descrizione della merce");
+			if ((decimal)(optDicRif1.Checked ? txtIMPOPERAZIONE : txtIMPFINOACONCORRENZA).EditValue <= 0)
+				anomalie.Add("L'importo della dichiarazione deve essere maggiore di zero");
+			string cf = txtDESTCF.Text.Trim();
+			if (!chkDOGANA.Checked && cf == "")
+				anomalie.Add("Manca il codice fiscale del destinatario");
+			if (!chkDOGANA.Checked && cf.Length == 16
+				&& (txtDESTCOGNOME.Text.Trim() == "" || txtDESTNOME.Text.Trim() == "" || !(optSessoM.Checked || optSessoF.Checked)))
+				anomalie.Add("Mancano cognome, nome o sesso del destinatario");
+			if (!chkDOGANA.Checked && Regex.IsMatch(cf, @"^\d{11}$") && txtDESTDENOMINAZIONE.Text.Trim() == "")
+				anomalie.Add("Manca la denominazione del destinatario");
+			if (chkINTEGRATIVA.Checked && !(Regex.IsMatch(txtPROTOCOLLO1.Text, @"^\d{17}$") && Regex.IsMatch(txtPROTOCOLLO2.Text, @"^\d{6}$")))
+				anomalie.Add("Numeri di protocollo dell'integrativa non validi (17 e 6 cifre)");
+			return anomalie;
+		}
+
+		// An option's value in the archive: its number, or its letter where the column holds text.
+		static object Valore(RadioButton opzione, int numero, DataColumn colonna)
+			=> colonna.DataType == typeof(string) ? (object)opzione.Text : numero;
+
+		// Reads the form's fields into a declaration's row, each into the column named after it.
+		void Leggi(DataRow riga)
+		{
+			foreach (DataColumn colonna in riga.Table.Columns)
+				if (opzioni.TryGetValue(colonna.ColumnName, out RadioButton[] coppia))
+				{
+					RadioButton scelta = coppia.FirstOrDefault(opzione => opzione.Checked);
+					riga[colonna] = scelta == null ? DBNull.Value : Valore(scelta, Array.IndexOf(coppia, scelta) + 1, colonna);
+				}
+				else if (Campo("txt" + colonna.ColumnName) is TextEdit testo)
+					riga[colonna] = Convert.ChangeType(testo.EditValue, colonna.DataType);
+				else if (Campo("chk" + colonna.ColumnName) is CheckEdit casella)
+					riga[colonna] = casella.Checked;
+		}
+
+		// Fills the form's fields from a declaration's row.
+		void Scrivi(DataRow riga)
+		{
+			foreach (DataColumn colonna in riga.Table.Columns)
+				if (opzioni.TryGetValue(colonna.ColumnName, out RadioButton[] coppia))
+					for (int i = 0; i < coppia.Length; i++)
+						coppia[i].Checked = riga[colonna].Equals(Valore(coppia[i], i + 1, colonna));
+				else if (Campo("txt" + colonna.ColumnName) is TextEdit testo)
+					testo.EditValue = riga[colonna];
+				else if (Campo("chk" + colonna.ColumnName) is CheckEdit casella)
+					casella.Checked = (bool)riga[colonna];
+		}
+
+		Control Campo(string nome) => Controls.Find(nome, true).FirstOrDefault();
 	}
 }
