@@ -2,6 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.Data;
 using System.Globalization;
+using System.IO;
 using System.Linq;
 using System.Text.RegularExpressions;
 using System.Windows.Forms;
@@ -38,6 +39,8 @@ namespace DichiarazioniIntento2023
 			BarButtonItemSalva.ItemClick += BarButtonItemSalva_ItemClick;
 			BarButtonItemElimina.ItemClick += BarButtonItemElimina_ItemClick;
 			BarButtonItemInfo.ItemClick += BarButtonItemInfo_ItemClick;
+			BarButtonItemTelematico.ItemClick += BarButtonItemTelematico_ItemClick;
+			BarButtonItemPDF.ItemClick += BarButtonItemPDF_ItemClick;
 			cmdHelp.Click += cmdHelp_Click;
 			optDicRif1.CheckedChanged += optDicRif_CheckedChanged;
 			optDicRif2.CheckedChanged += optDicRif_CheckedChanged;
@@ -64,6 +67,53 @@ namespace DichiarazioniIntento2023
 
 		void BarButtonItemInfo_ItemClick(object sender, ItemClickEventArgs e)
 			=> MessageBox.Show(Text + "\nVersione " + GetType().Assembly.GetName().Version, BarButtonItemInfo.Caption, MessageBoxButtons.OK, MessageBoxIcon.Information);
+
+		void BarButtonItemTelematico_ItemClick(object sender, ItemClickEventArgs e)
+		{
+			if (Dichiarazione() == null)
+				MessageBox.Show("Salvare la dichiarazione prima di crearne il file telematico.", Text, MessageBoxButtons.OK, MessageBoxIcon.Warning);
+			else
+				Uscita(CreaTelematico);
+		}
+
+		void BarButtonItemPDF_ItemClick(object sender, ItemClickEventArgs e)
+		{
+			BarButtonItemSalva_ItemClick(sender, e);
+			if (azienda != null)
+				Uscita(CreaPdf);
+		}
+
+		// Stops on the anomalies and lists them; else asks the folder and writes an output there behind the wait form.
+		void Uscita(Func<string, string> scrivi)
+		{
+			List<string> anomalie = Anomalie();
+			if (anomalie.Count > 0)
+				MessageBox.Show("Presenza di anomalie:\n" + string.Join("\n", anomalie), Text, MessageBoxButtons.OK, MessageBoxIcon.Warning);
+			else if (FolderBrowserDialogCartellaSingoliFile.ShowDialog(this) == DialogResult.OK)
+			{
+				string percorso;
+				SplashScreenManager1.ShowWaitForm();
+				try
+				{
+					percorso = scrivi(FolderBrowserDialogCartellaSingoliFile.SelectedPath);
+				}
+				finally
+				{
+					SplashScreenManager1.CloseWaitForm();
+				}
+				MessageBox.Show("Creato il file " + percorso, Text, MessageBoxButtons.OK, MessageBoxIcon.Information);
+			}
+		}
+
+		// The outputs' name: the company's codice fiscale and the declaration's number, from txtNUMERO.
+		string NomeFile => "DI2023_" + azienda["CF"] + "_" + Convert.ToInt32(txtNUMERO.EditValue);
+
+		// Writes the current company's saved declaration as the telematic file into a folder.
+		internal string CreaTelematico(string cartella)
+			=> Telematico.Scrivi(Path.Combine(cartella, NomeFile + ".txt"), azienda, Dichiarazione(), Convert.ToInt32(txtNUMERO.EditValue));
+
+		// Writes the form's declaration as a PDF into a folder.
+		internal string CreaPdf(string cartella) => Stampa.Scrivi(Path.Combine(cartella, NomeFile + ".pdf"), tabModello);
 
 		// The amount beside the checked option is the one that can be typed.
 		void optDicRif_CheckedChanged(object sender, EventArgs e)

@@ -9,7 +9,7 @@ namespace DichiarazioniIntento2023.Tests
 		public void LAziendaSceltaRiempieLeEtichetteELaBarraDiStato()
 		{
 			frmModello form = Apri();
-			Rispondi(elenco =>
+			Rispondi<frmElenco>(elenco =>
 			{
 				elenco.Griglia.Rows.Add(null, "ALFA SPA", "01234567890");
 				elenco.Griglia.Rows.Add(null, "BETA SRL", "RSSMRA80A01H501U", "09876543210");
@@ -28,7 +28,7 @@ namespace DichiarazioniIntento2023.Tests
 		{
 			frmModello form = Apri();
 			form.archivio.Destinatari.Rows.Add(null, "VRDLCU70B41F205X", "", "VERDI", "LUCIA", "F", "");
-			Rispondi(elenco => Scegli(elenco, 0));
+			Rispondi<frmElenco>(elenco => Scegli(elenco, 0));
 			form.tabModello.SelectedPage = form.UiTabPageDichiarazione;
 			form.cmdHelp.PerformClick();
 
@@ -43,14 +43,14 @@ namespace DichiarazioniIntento2023.Tests
 			frmModello form = Apri();
 			foreach (string nome in new[] { "ALFA SPA", "BETA SRL", "DELTA SRL" })
 				form.archivio.Aziende.Rows.Add(null, nome);
-			Rispondi(elenco =>
+			Rispondi<frmElenco>(elenco =>
 			{
 				elenco.Griglia.Rows.RemoveAt(1);
 				Scegli(elenco, 1);
 			});
 			Clicca(form, "Aziende");
 			Assert.Equal("DELTA SRL", form.lblDenominazione.Text);
-			Rispondi(elenco =>
+			Rispondi<frmElenco>(elenco =>
 			{
 				elenco.Griglia.Rows.Add(null, "01234567890", "01234567890", "", "", "", "GAMMA SNC");
 				elenco.cmdOK.PerformClick();
@@ -70,7 +70,7 @@ namespace DichiarazioniIntento2023.Tests
 			frmModello form = Apri();
 			form.archivio.Aziende.Rows.Add(null, "ALFA SPA");
 			form.archivio.Salva();
-			Rispondi(elenco =>
+			Rispondi<frmElenco>(elenco =>
 			{
 				elenco.Griglia.Rows[0].Cells[1].Value = "CAMBIATA";
 				elenco.Griglia.Rows.Add(null, "BETA SRL");

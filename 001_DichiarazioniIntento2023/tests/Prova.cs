@@ -23,17 +23,17 @@ namespace DichiarazioniIntento2023.Tests
 		protected static void Clicca(frmModello form, string caption)
 			=> ((ToolStrip)form.RibbonControl).Items.Cast<ToolStripItem>().First(i => i.Text == caption).PerformClick();
 
-		// Answers the list that a click opens, once it shows.
-		protected void Rispondi(Action<frmElenco> risposta)
+		// Answers the window that a click opens, once it shows.
+		protected void Rispondi<T>(Action<T> risposta) where T : Form
 		{
 			timer = new Timer { Interval = 50 };
 			timer.Tick += (sender, e) =>
 			{
-				frmElenco elenco = Application.OpenForms.OfType<frmElenco>().FirstOrDefault();
-				if (elenco == null)
+				T finestra = Application.OpenForms.OfType<T>().FirstOrDefault(f => f.Modal);
+				if (finestra == null)
 					return;
 				timer.Dispose();
-				risposta(elenco);
+				risposta(finestra);
 			};
 			timer.Start();
 		}
