@@ -105,12 +105,15 @@ namespace DichiarazioniIntento2023
 			}
 		}
 
-		// The outputs' name: the company's codice fiscale and the declaration's number, from txtNUMERO.
-		string NomeFile => "DI2023_" + azienda["CF"] + "_" + Convert.ToInt32(txtNUMERO.EditValue);
+		// The declaration's progressive number in the outputs.
+		int Numero => Convert.ToInt32(txtNUMERO.EditValue);
+
+		// The outputs' name: the company's codice fiscale and the declaration's number.
+		string NomeFile => "DI2023_" + azienda["CF"] + "_" + Numero;
 
 		// Writes the current company's saved declaration as the telematic file into a folder.
 		internal string CreaTelematico(string cartella)
-			=> Telematico.Scrivi(Path.Combine(cartella, NomeFile + ".txt"), azienda, Dichiarazione(), Convert.ToInt32(txtNUMERO.EditValue));
+			=> Telematico.Scrivi(Path.Combine(cartella, NomeFile + ".txt"), azienda, Dichiarazione(), Numero);
 
 		// Writes the form's declaration as a PDF into a folder.
 		internal string CreaPdf(string cartella) => Stampa.Scrivi(Path.Combine(cartella, NomeFile + ".pdf"), tabModello);
@@ -152,8 +155,9 @@ namespace DichiarazioniIntento2023
 				return;
 			foreach (string colonna in new[] { "CF", "PIVA", "COGNOME", "NOME", "DENOMINAZIONE" })
 				Campo("txtDEST" + colonna).Text = destinatario[colonna].ToString();
-			optSessoM.Checked = destinatario["SESSO"].ToString().ToUpper() == "M";
-			optSessoF.Checked = destinatario["SESSO"].ToString().ToUpper() == "F";
+			string sesso = destinatario["SESSO"].ToString().ToUpper();
+			optSessoM.Checked = sesso == "M";
+			optSessoF.Checked = sesso == "F";
 		}
 
 		// The current company's declaration in the archive, if it has one.
