@@ -169,9 +169,15 @@ namespace DichiarazioniIntento2023
 		{
 			DataRow riga = Dichiarazione();
 			Scrivi(riga ?? predefinita);
+			MostraIdentificativo(riga);
+			lblAnomalia.Visible = false;
+		}
+
+		// Shows a declaration's ID and creation date; 0 and none when there is no declaration.
+		void MostraIdentificativo(DataRow riga)
+		{
 			lblID.Text = riga?["ID"].ToString() ?? "0";
 			lblDATACREAZIONEMOD.Text = riga == null ? "" : ((DateTime)riga["DATACREAZIONE"]).ToString("dd/MM/yyyy");
-			lblAnomalia.Visible = false;
 		}
 
 		// Writes the form into the current company's declaration, a new one with the next ID and today's date
@@ -190,7 +196,7 @@ namespace DichiarazioniIntento2023
 			}
 			Leggi(riga);
 			archivio.Salva();
-			MostraDichiarazione();
+			MostraIdentificativo(riga);
 			lblAnomalia.Visible = Anomalie().Count > 0;
 			return true;
 		}
