@@ -1,9 +1,11 @@
 // Stand-in for DevExpress.XtraEditors (not the vendor's code): the editors are thin subclasses of the
-// matching WinForms controls; a numeric mask gives a decimal EditValue, shown with the mask's format.
+// matching WinForms controls; a numeric mask gives a decimal EditValue, shown with the mask's format, and a
+// simple mask takes the typed digits into its 0 positions, with its literals between them.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
 using System.Globalization;
+using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Data.Mask;
 using DevExpress.Utils;
@@ -61,6 +63,21 @@ namespace DevExpress.XtraEditors
 			Properties.Reformat();
 			base.OnValidated(e);
 		}
+
+		// With a simple mask, a typed character is taken only where the mask can hold it, and the text is masked again.
+		protected override void OnKeyPress(KeyPressEventArgs e)
+		{
+			base.OnKeyPress(e);
+			if (e.Handled || char.IsControl(e.KeyChar) || !Properties.Simple)
+				return;
+			e.Handled = true;
+			int after = Text.Length - SelectionStart - SelectionLength;
+			string masked = Properties.Mask(Text.Remove(SelectionStart, SelectionLength).Insert(SelectionStart, e.KeyChar.ToString()));
+			if (masked == null)
+				return;
+			Text = masked;
+			SelectionStart = Math.Max(0, masked.Length - after);
+		}
 	}
 
 	public class RepositoryItemTextEdit : ISupportInitialize
@@ -81,6 +98,27 @@ namespace DevExpress.XtraEditors
 		public MaskSettings MaskSettings { get; }
 
 		internal bool Numeric => MaskSettings.Get("MaskManagerType") as Type == typeof(NumericMaskManager);
+
+		internal bool Simple => MaskSettings.Get("MaskManagerType") as Type == typeof(SimpleMaskManager);
+
+		// Lays a text's digits into the mask's 0 positions, each literal before a digit, and last the literal that the
+		// text ends with where the mask has it next; null when the text holds more digits or other characters.
+		internal string Mask(string text)
+		{
+			string mask = (string)MaskSettings.Get("mask");
+			string digits = new string(text.Where(char.IsDigit).ToArray());
+			if (digits.Length > mask.Count(position => position == '0') || text.Any(c => !char.IsDigit(c) && mask.IndexOf(c) < 0))
+				return null;
+			string masked = "";
+			int next = 0;
+			foreach (char position in mask)
+			{
+				if (next == digits.Length && (position == '0' || !text.EndsWith(position.ToString())))
+					break;
+				masked += position == '0' ? digits[next++] : position;
+			}
+			return masked;
+		}
 
 		// The mask's culture: the one it names, else the current one.
 		CultureInfo Culture => MaskSettings.Get("culture") is string name ? CultureInfo.GetCultureInfo(name) : CultureInfo.CurrentCulture;
