@@ -24,6 +24,13 @@ namespace DichiarazioniIntento2023
 				"DICIVAPRESENTATA", "ESPORTAZIONI", "CESSIONIINTRA", "CESSIONISANMARINO", "OPASSIMILATE", "OPSTRAORDINARIE");
 			Colonne(dichiarazioni, typeof(string), "DATAFIRMA", "FIRMAST", "DATAIMPEGNO", "FIRMASTINT", "DESCRIZIONEMERCE", "PROTOCOLLO1", "PROTOCOLLO2",
 				"DESTCF", "DESTPIVA", "DESTCOGNOME", "DESTNOME", "DESTSESSO", "DESTDENOMINAZIONE");
+			// A company's declaration goes with it: a company added later may be given its ID again.
+			Aziende.RowDeleting += (sender, e) =>
+			{
+				foreach (DataRow riga in dichiarazioni.Select())
+					if (riga["IDAzienda"].Equals(e.Row["ID"]))
+						riga.Delete();
+			};
 			if (File.Exists(Percorso))
 				ReadXml(Percorso, XmlReadMode.IgnoreSchema);
 			AcceptChanges();

@@ -72,7 +72,7 @@ namespace DichiarazioniIntento2023
 		{
 			if (Dichiarazione() == null)
 				MessageBox.Show("Salvare la dichiarazione prima di crearne il file telematico.", Text, MessageBoxButtons.OK, MessageBoxIcon.Warning);
-			else
+			else if (Salva())
 				Uscita(CreaTelematico);
 		}
 

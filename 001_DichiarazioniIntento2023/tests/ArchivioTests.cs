@@ -65,6 +65,27 @@ namespace DichiarazioniIntento2023.Tests
 		}
 
 		[Fact]
+		public void LaDichiarazioneDellAziendaEliminataNonPassaAChiNePrendeLID()
+		{
+			frmModello form = Apri();
+			form.archivio.Aziende.Rows.Add(null, "ALFA SPA");
+			form.ImpostaAzienda(form.archivio.Aziende.Rows.Add(null, "BETA SRL"));
+			form.txtDESCRIZIONEMERCE.Text = "Semilavorati";
+			form.Salva();
+			Rispondi<frmElenco>(elenco =>
+			{
+				elenco.Griglia.Rows.RemoveAt(1);
+				Scegli(elenco, 0);
+			});
+			Clicca(form, "Aziende");
+
+			frmModello nuova = Apri();
+			nuova.ImpostaAzienda(nuova.archivio.Aziende.Rows.Add(null, "GAMMA SNC"));
+			Assert.Equal(2, nuova.azienda["ID"]);
+			Assert.Equal("", nuova.txtDESCRIZIONEMERCE.Text);
+		}
+
+		[Fact]
 		public void AnnullaNonCambiaNulla()
 		{
 			frmModello form = Apri();

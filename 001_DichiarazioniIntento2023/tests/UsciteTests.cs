@@ -75,6 +75,16 @@ namespace DichiarazioniIntento2023.Tests
 
 			Assert.Equal(new[] { "DI2023.xml" }, Directory.GetFiles(Archivio.Cartella, "*", SearchOption.AllDirectories).Select(Path.GetFileName));
 			Assert.True(form.lblAnomalia.Visible);
+
+			form.txtDESCRIZIONEMERCE.Text = "Semilavorati";
+			form.FolderBrowserDialogCartellaSingoliFile.SelectedPath = Cartella();
+			Rispondi<Form>(cartella =>
+			{
+				cartella.DialogResult = DialogResult.OK;
+				Rispondi<Form>(avviso => avviso.Close());
+			});
+			Clicca(form, "Crea file telematico");
+			Assert.Equal("SEMILAVORATI", File.ReadAllText(Path.Combine(Cartella(), "DI2023_01234567890_7.txt")).Substring(1902 + 503, 12));
 		}
 
 		[Fact]
