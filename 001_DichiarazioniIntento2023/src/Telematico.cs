@@ -81,7 +81,7 @@ namespace DichiarazioniIntento2023
 		};
 
 		// Writes the file: the declaration is numbered by numero; the sender is the intermediary, when the
-		// company has one, else the company itself.
+		// company has one, else the company itself; of the two amounts, only the one of the chosen reference counts.
 		public static string Scrivi(string percorso, DataRow azienda, DataRow dichiarazione, int numero)
 		{
 			var valori = new Dictionary<string, object>();
@@ -93,6 +93,7 @@ namespace DichiarazioniIntento2023
 			valori["NUMERO"] = numero;
 			valori["ANNO"] = 2023;
 			valori["NUMERORECORDB"] = 1;
+			valori[Equals(valori["DICRIF"], 1) ? "IMPFINOACONCORRENZA" : "IMPOPERAZIONE"] = 0m;
 			var file = new StringBuilder();
 			foreach (char record in "ABZ")
 			{

@@ -23,6 +23,7 @@ namespace DichiarazioniIntento2023.Tests
 			form.txtFIRMAST.Text = "Mario Rossi";
 			form.chkESPORTAZIONI.Checked = true;
 			form.optTIPOPLAFON_2.Checked = true;
+			form.txtIMPOPERAZIONE.EditValue = 50m;
 			form.Salva();
 			form.txtNUMERO.EditValue = 12;
 
