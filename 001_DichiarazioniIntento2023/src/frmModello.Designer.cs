@@ -1,4 +1,3 @@
-using Microsoft.VisualBasic.CompilerServices;
 using DevExpress.XtraBars.Ribbon;
 using DevExpress.XtraBars;
 
