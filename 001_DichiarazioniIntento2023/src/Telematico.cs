@@ -98,10 +98,10 @@ namespace DichiarazioniIntento2023
 			foreach (char record in "ABZ")
 			{
 				valori["TIPORECORD"] = record;
-				char[] righe = Enumerable.Repeat(' ', Lunghezza).ToArray();
+				char[] linea = Enumerable.Repeat(' ', Lunghezza).ToArray();
 				foreach (var campo in Tracciato.Where(campo => campo.record == record))
-					Formatta(valori[campo.valore], campo.lunghezza, campo.formato).CopyTo(0, righe, campo.posizione - 1, campo.lunghezza);
-				file.Append(righe).Append("\r\n");
+					Formatta(valori[campo.valore], campo.lunghezza, campo.formato).CopyTo(0, linea, campo.posizione - 1, campo.lunghezza);
+				file.Append(linea).Append("\r\n");
 			}
 			File.WriteAllText(percorso, file.ToString(), Encoding.GetEncoding("ISO-8859-1"));
 			return percorso;

@@ -49,18 +49,18 @@ namespace DichiarazioniIntento2023
 		{
 			Griglia.EndEdit();
 			var restano = new HashSet<DataRow>();
-			foreach (DataGridViewRow righeGriglia in Griglia.Rows)
+			foreach (DataGridViewRow rigaGriglia in Griglia.Rows)
 			{
-				if (righeGriglia.IsNewRow)
+				if (rigaGriglia.IsNewRow)
 					continue;
-				DataRow riga = (DataRow)righeGriglia.Tag ?? tabella.NewRow();
+				DataRow riga = (DataRow)rigaGriglia.Tag ?? tabella.NewRow();
 				foreach (DataColumn colonna in tabella.Columns)
 					if (!colonna.ReadOnly)
-						riga[colonna] = righeGriglia.Cells[colonna.Ordinal].Value ?? DBNull.Value;
+						riga[colonna] = rigaGriglia.Cells[colonna.Ordinal].Value ?? DBNull.Value;
 				if (riga.RowState == DataRowState.Detached)
 					tabella.Rows.Add(riga);
 				restano.Add(riga);
-				if (righeGriglia == Griglia.CurrentRow)
+				if (rigaGriglia == Griglia.CurrentRow)
 					Scelta = riga;
 			}
 			foreach (DataRow riga in tabella.Rows.Cast<DataRow>().Except(restano).ToList())

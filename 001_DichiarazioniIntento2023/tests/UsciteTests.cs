@@ -16,7 +16,7 @@ namespace DichiarazioniIntento2023.Tests
 		}
 
 		[Fact]
-		public void IlFileTelematicoHaIRecordABZConICampiAlloroPosto()
+		public void IlFileTelematicoHaIRecordABZConICampiAlLoroPosto()
 		{
 			frmModello form = DichiarazioneTests.Compilata();
 			form.archivio.Aziende.Rows[0]["DATANASCITA"] = "01/02/1970";
